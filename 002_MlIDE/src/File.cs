@@ -1,0 +1,53 @@
+using System.Text;
+using System.IO;
+
+public class File
+{
+    private System.Text.Encoding Encoding;
+
+    /// <summary>
+    /// Reads the whole file, then guesses its encoding. Returns an empty string when no encoding is
+    /// guessed.
+    /// </summary>
+    public string LoadText(string FilePath)
+    {
+        FileStream fs=new FileStream(FilePath,FileMode.Open,FileAccess.Read);
+         Encoding enc;
+        byte[] b=new byte[fs.Length];
+        fs.Read(b, 0, b.Length);
+        fs.Close();
+        enc = CharFunc.GetCode(b);
+        if (enc != null)
+            return enc.GetString(b);
+        else
+            return "";
+
+    }
+
+    /// <summary>
+    /// Always writes Shift_JIS and overwrites any existing file. Returns true or throws.
+    /// </summary>
+    public bool SaveText(string FilePath,string Contents)
+    {
+	   StreamWriter oWriter;
+	   oWriter = null;
+	try
+	{
+		//Shift_JISで出力
+		oWriter = new StreamWriter(FilePath ,false , Encoding.GetEncoding("shift_jis"));
+		oWriter.Write(Contents);
+
+	}
+	finally
+	{
+		// oWriter stays null if the constructor throws, so there is nothing to close.
+		if (oWriter != null)
+			{
+				oWriter.Close();
+			}
+	}
+
+	return true;
+    }
+    
+}
