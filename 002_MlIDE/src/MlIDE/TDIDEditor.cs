@@ -58,7 +58,7 @@ namespace MlIDE
             {
                 // Editfile is set only after the user confirms the dialog. A cancelled dialog
                 // leaves the current file name unchanged.
-                fs.LoadText(oFD1.FileName);
+                TextBox1.Text = fs.LoadText(oFD1.FileName);
                 Editfile = oFD1.FileName;
                 return (true);
             }

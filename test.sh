@@ -1,0 +1,10 @@
+#!/usr/bin/env bash
+# Builds the whole project and runs every test assembly under Mono. The tests open windows: run it
+# under a display (DISPLAY set), or as `xvfb-run -a bash test.sh`.
+set -euo pipefail
+cd "$(dirname "$0")"
+dotnet build MlEditor1.slnx -c Release -nologo -v q
+packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
+mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
+  002_MlIDE/tests/MlIDE.Tests/bin/Release/net48/MlIDE.Tests.dll \
+  -parallel none
