@@ -14,7 +14,7 @@ Public Class Dock_02
     End Sub
     Public Sub Open(ByVal Path As String)
         'テキスト読み込み
-        FileProp.Path = Path
+        ReadFileProp(Path)
         Me.EditorFooty1.Open(Path)
         Me.Text = System.IO.Path.GetFileName(Path)
         Me.EditorFooty1.SetFocus()
@@ -35,10 +35,32 @@ Public Class Dock_02
         ' the argument.
         If SaveResult Then
             Me.Text = System.IO.Path.GetFileName(Me.EditorFooty1.Editfile)
-            FileProp.Path = Me.EditorFooty1.Editfile
+            ReadFileProp(Me.EditorFooty1.Editfile)
         End If
         Return SaveResult
     End Function
+    ''' <summary>
+    ''' Fills the details that the property pane shows from the file on disk.
+    ''' </summary>
+    Private Sub ReadFileProp(ByVal Path As String)
+        Dim Info As New System.IO.FileInfo(Path)
+        With FileProp
+            .Path = Path
+            .FileName = Info.Name
+            ._Extension = Info.Extension
+            ._FileCreationTime = Info.CreationTime
+            ._LastWriteTime = Info.LastWriteTime
+            ._LastAccessTime = Info.LastAccessTime
+            ._FileReadOnly = Info.IsReadOnly
+            ._HiddenFile = Info.Attributes.HasFlag(IO.FileAttributes.Hidden)
+            ._SystemFile = Info.Attributes.HasFlag(IO.FileAttributes.System)
+            ._Archived = Info.Attributes.HasFlag(IO.FileAttributes.Archive)
+            ._Device = Info.Attributes.HasFlag(IO.FileAttributes.Device)
+            ._Temporary = Info.Attributes.HasFlag(IO.FileAttributes.Temporary)
+            ._Compressed = Info.Attributes.HasFlag(IO.FileAttributes.Compressed)
+            ._Encrypted = Info.Attributes.HasFlag(IO.FileAttributes.Encrypted)
+        End With
+    End Sub
     '一時保存 (未保存でも保存される)
     Public Sub _sSave(ByVal path As String)
         Me.EditorFooty1.sSave(path)

@@ -166,7 +166,7 @@ Partial Class FormMain
         DockPaneStripToolWindowGradient1.InactiveTabGradient = TabGradient7
         DockPaneStripSkin1.ToolWindowGradient = DockPaneStripToolWindowGradient1
         DockPanelSkin1.DockPaneStripSkin = DockPaneStripSkin1
-        Me.DockPanel1.Skin = DockPanelSkin1
+        Me.DockPanel1.Theme = New DockTheme.PlainTheme(DockPanelSkin1)
         Me.DockPanel1.TabIndex = 4
         '
         'TimerMain

@@ -296,7 +296,7 @@ Public Class FormMain
     End Sub
 
     Private Sub ログ(sender As Object, e As EventArgs) Handles ログLToolStripMenuItem.Click
-        My.Settings.DockWindows_ErrorWindowShow = sender.Checked
+        My.Settings.DockWindows_LogWindowShow = sender.Checked
         If ログLToolStripMenuItem.Checked = False Then
             Dock04.Hide()
         Else
@@ -305,7 +305,7 @@ Public Class FormMain
     End Sub
 
     Private Sub プロパティウィンドウ(sender As Object, e As EventArgs) Handles プロパティウィンドウToolStripMenuItem.Click
-        My.Settings.DockWindows_ErrorWindowShow = sender.Checked
+        My.Settings.DockWindows_PropertyWindowShow = sender.Checked
         If プロパティウィンドウToolStripMenuItem.Checked = False Then
             Dock07.Hide()
         Else

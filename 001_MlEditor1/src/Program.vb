@@ -5,7 +5,7 @@ Public Module Program
         Application.EnableVisualStyles()
         ' Must run before FormMain is created, or Windows Forms throws.
         Application.SetCompatibleTextRenderingDefault(False)
-        Dim MainForm As New FormMain
+        Dim MainForm As FormMain = My.Forms.FormMain
         SplashScreen.ShowSplash(MainForm)
         System.Threading.Thread.Sleep(1500)
         Application.Run(MainForm)
