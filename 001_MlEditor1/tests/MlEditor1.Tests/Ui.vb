@@ -2,17 +2,34 @@
 ''' Starts the main window as Program.Main does and answers the modal windows that a command opens, as a user would.
 ''' </summary>
 Module Ui
-    Public Function StartMain() As FormMain
-        MlEditor1.My.MySettings.Default.Reset()
-        Dim Main = MlEditor1.My.MyProject.Forms.FormMain
-        Main.Show()
-        Application.DoEvents()
-        Return Main
-    End Function
+    Public ReadOnly ShiftJis As Text.Encoding = Text.Encoding.GetEncoding("shift_jis")
 
-    Public Sub CloseMain()
-        MlEditor1.My.MyProject.Forms.FormMain.Close()
-        MlEditor1.My.MyProject.Forms.FormMain = Nothing
+    ''' <summary>
+    ''' Runs Test on a thread of its own, the program's UI thread: there the main window is made and shown as
+    ''' Program.Main does, with the settings at their defaults, and closed after.
+    ''' </summary>
+    Public Sub WithMain(ByVal Test As Action(Of FormMain))
+        Dim Failure As Exception = Nothing
+        Dim UiThread As New Threading.Thread(
+            Sub()
+                Try
+                    MlEditor1.My.MySettings.Default.Reset()
+                    Dim Main = MlEditor1.My.MyProject.Forms.FormMain
+                    Main.Show()
+                    Application.DoEvents()
+                    Try
+                        Test(Main)
+                    Finally
+                        Main.Close()
+                    End Try
+                Catch ex As Exception
+                    Failure = ex
+                End Try
+            End Sub)
+        UiThread.SetApartmentState(Threading.ApartmentState.STA)
+        UiThread.Start()
+        UiThread.Join()
+        If Failure IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(Failure).Throw()
     End Sub
 
     Public Sub OnNextDialog(ByVal Answer As Action(Of Form))
@@ -36,6 +53,19 @@ Module Ui
     Public Sub Press(ByVal ButtonText As String)
         OnNextDialog(Sub(Dialog) Dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = ButtonText).PerformClick())
     End Sub
+
+    ''' <summary>
+    ''' Opens Path through File > Open and returns its tab.
+    ''' </summary>
+    Public Function OpenFile(ByVal Main As FormMain, ByVal Path As String) As Dock_02
+        ChooseFile(Path)
+        Main.開くO9ToolStripMenuItem.PerformClick()
+        Return CType(Main.CurEditor, Dock_02)
+    End Function
+
+    Public Function Footy(ByVal Editor As Dock_02) As ManagedFooty2.Footy2Control
+        Return Editor.EditorFooty1.Controls.OfType(Of ManagedFooty2.Footy2Control)().Single()
+    End Function
 
     Public Function NewFolder() As String
         Return Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
