@@ -16,7 +16,7 @@ Public Class DialogFind
     ''' Bound to Click, not CheckedChanged.
     ''' </summary>
     Private Sub RadioButton_front_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_front.Click
-        RadioButton_back.Checked = ChangeBoolean(RadioButton_back.Checked)
+        RadioButton_back.Checked = ChangeBoolean(RadioButton_front.Checked)
     End Sub
 
     Private Sub RadioButton_back_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_back.Click

@@ -24,9 +24,9 @@ Public Class Dock_01
         '一時ファイルを削除
         If My.Computer.FileSystem.FileExists(_temppath) Then
             ' Skipped when no preview was shown, since FileExists is False for a Nothing path.
-            My.Computer.FileSystem.DeleteFile(_temppath, _
-                           Microsoft.VisualBasic.FileIO.UIOption.OnlyErrorDialogs, _
-                           Microsoft.VisualBasic.FileIO.RecycleOption.DeletePermanently)
+            ' The plain overload deletes permanently with only error dialogs; Mono's VB runtime fails the overload
+            ' that names those options.
+            My.Computer.FileSystem.DeleteFile(_temppath)
         End If
     End Sub
 

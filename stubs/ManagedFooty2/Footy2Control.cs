@@ -103,6 +103,10 @@ namespace ManagedFooty2
 
         private bool edited;
 
+        // Texts before each edit, and texts undone; shownText is the text as the last edit left it.
+        private readonly Stack<string> undone = new Stack<string>(), redone = new Stack<string>();
+        private string shownText = "";
+
         public Footy2Control()
         {
             AcceptsTab = true;
@@ -157,12 +161,37 @@ namespace ManagedFooty2
 
         private void SetContent(string text)
         {
-            quiet = true;
-            Text = text;
-            quiet = false;
-            ApplyEmphasis();
+            ShowText(text);
             Select(0, 0);
             edited = false;
+            undone.Clear();
+            redone.Clear();
+        }
+
+        private void ShowText(string text)
+        {
+            quiet = true;
+            Text = shownText = text;
+            quiet = false;
+            ApplyEmphasis();
+        }
+
+        public new void Undo()
+        {
+            Restore(undone, redone);
+        }
+
+        public new void Redo()
+        {
+            Restore(redone, undone);
+        }
+
+        private void Restore(Stack<string> from, Stack<string> to)
+        {
+            if (from.Count == 0) return;
+            to.Push(Text);
+            ShowText(from.Pop());
+            edited = true;
         }
 
         /// <summary>Selects the next match after the selection, or with Backward the last one before it.</summary>
@@ -176,6 +205,12 @@ namespace ManagedFooty2
             if (found < 0) return false;
             Select(found, text.Length);
             return true;
+        }
+
+        /// <summary>Pastes the clipboard's plain text: Mono's RichTextBox would add the line end of the pasted RTF.</summary>
+        public new void Paste()
+        {
+            SelectedText = Clipboard.GetText();
         }
 
         /// <summary>Only the text and background colours are drawn; this control has no ruler, line numbers or marks.</summary>
@@ -261,7 +296,11 @@ namespace ManagedFooty2
         protected override void OnTextChanged(EventArgs e)
         {
             base.OnTextChanged(e);
-            if (!quiet) edited = true;
+            if (quiet) return;
+            edited = true;
+            undone.Push(shownText);
+            redone.Clear();
+            shownText = Text;
         }
 
         protected override void OnSelectionChanged(EventArgs e)
