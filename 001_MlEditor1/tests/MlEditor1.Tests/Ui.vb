@@ -6,21 +6,21 @@ Module Ui
 
     ''' <summary>
     ''' Runs Test on a thread of its own, the program's UI thread: there the main window is made and shown as
-    ''' Program.Main does, with the settings at their defaults, and closed after.
+    ''' Program.Main does, with the settings at their defaults, and closed after. With Shown False the test shows it.
     ''' </summary>
-    Public Sub WithMain(ByVal Test As Action(Of FormMain))
+    Public Sub WithMain(ByVal Test As Action(Of FormMain), Optional ByVal Shown As Boolean = True)
         Dim Failure As Exception = Nothing
         Dim UiThread As New Threading.Thread(
             Sub()
                 Try
                     MlEditor1.My.MySettings.Default.Reset()
                     Dim Main = MlEditor1.My.MyProject.Forms.FormMain
-                    Main.Show()
+                    If Shown Then Main.Show()
                     Application.DoEvents()
                     Try
                         Test(Main)
                     Finally
-                        Main.Close()
+                        If Not Main.IsDisposed Then Main.Close()
                     End Try
                 Catch ex As Exception
                     Failure = ex
@@ -33,15 +33,20 @@ Module Ui
     End Sub
 
     Public Sub OnNextDialog(ByVal Answer As Action(Of Form))
+        Dim Open = ModalWindows()
         Dim Timer As New Timer With {.Interval = 100}
         AddHandler Timer.Tick, Sub()
-                                   Dim Dialog = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal)
+                                   Dim Dialog = ModalWindows().Except(Open).FirstOrDefault()
                                    If Dialog Is Nothing Then Exit Sub
                                    Timer.Dispose()
                                    Answer(Dialog)
                                End Sub
         Timer.Start()
     End Sub
+
+    Private Function ModalWindows() As List(Of Form)
+        Return Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Modal AndAlso f.Visible).ToList()
+    End Function
 
     Public Sub ChooseFile(ByVal Path As String)
         OnNextDialog(Sub(Dialog)
