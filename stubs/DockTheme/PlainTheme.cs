@@ -78,6 +78,7 @@ namespace DockTheme
             private Rectangle CloseBounds { get { return new Rectangle(Width - Height, 0, Height, Height); } }
 
             protected override int MeasureHeight() { return Font.Height + 8; }
+            protected override void OnRefreshChanges() { Invalidate(); }
             protected override void EnsureTabVisible(IDockContent content) { }
 
             protected override Rectangle GetTabBounds(Tab tab)
@@ -136,6 +137,7 @@ namespace DockTheme
             private Rectangle CloseBounds { get { return new Rectangle(Width - Height, 0, Height, Height); } }
 
             protected override int MeasureHeight() { return Font.Height + 6; }
+            protected override void OnRefreshChanges() { Invalidate(); }
 
             protected override void OnPaint(PaintEventArgs e)
             {
