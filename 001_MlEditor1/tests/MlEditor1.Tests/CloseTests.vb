@@ -2,47 +2,21 @@
 ''' Closing a document with the "x" of its tab strip.
 ''' </summary>
 Public Class CloseTests
-    Private ReadOnly File As String = Path.Combine(NewFolder(), "page.html")
-
-    Private Function OpenEdited(ByVal Main As FormMain) As Dock_02
+    <Theory>
+    <InlineData("Cancel", 3, "old")>
+    <InlineData("No", 2, "old")>
+    <InlineData("Yes", 2, "new old")>
+    Public Sub ClosingAnEditedDocumentAsksToSave(ByVal Answer As String, ByVal Documents As Integer, ByVal Saved As String)
+        Dim File = Path.Combine(NewFolder(), "page.html")
         IO.File.WriteAllText(File, "old")
-        Main.新規作成NToolStripMenuItem.PerformClick()
-        Dim Editor = OpenFile(Main, File)
-        Footy(Editor).SelectedText = "new "
-        Return Editor
-    End Function
-
-    <Fact>
-    Public Sub CancelKeepsTheTab()
         WithMain(Sub(Main)
-                     Dim Editor = OpenEdited(Main)
-                     Press("Cancel")
+                     Main.新規作成NToolStripMenuItem.PerformClick()
+                     Dim Editor = OpenFile(Main, File)
+                     Footy(Editor).SelectedText = "new "
+                     Press(Answer)
                      Editor.Pane.CloseActiveContent()
-                     Assert.False(Editor.IsDisposed)
-                     Assert.Equal(3, Main.DockPanel1.DocumentsCount)
-                     Assert.Equal("old", IO.File.ReadAllText(File))
-                 End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub NoDiscardsTheChanges()
-        WithMain(Sub(Main)
-                     Dim Editor = OpenEdited(Main)
-                     Press("No")
-                     Editor.Pane.CloseActiveContent()
-                     Assert.Equal(2, Main.DockPanel1.DocumentsCount)
-                     Assert.Equal("old", IO.File.ReadAllText(File))
-                 End Sub)
-    End Sub
-
-    <Fact>
-    Public Sub YesSavesThenCloses()
-        WithMain(Sub(Main)
-                     Dim Editor = OpenEdited(Main)
-                     Press("Yes")
-                     Editor.Pane.CloseActiveContent()
-                     Assert.Equal(2, Main.DockPanel1.DocumentsCount)
-                     Assert.Equal("new old", IO.File.ReadAllText(File))
+                     Assert.Equal(Documents, Main.DockPanel1.DocumentsCount)
+                     Assert.Equal(Saved, IO.File.ReadAllText(File))
                  End Sub)
     End Sub
 

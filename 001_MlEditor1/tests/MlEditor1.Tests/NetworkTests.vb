@@ -71,10 +71,7 @@ Public Class NetworkTests
 
                      Dim Warning As String = Nothing
                      Answer(Url & "missing.html", "secret")
-                     OnNextDialog(Sub(Box)
-                                      Warning = Box.Text
-                                      Box.Controls.OfType(Of Button)().First().PerformClick()
-                                  End Sub)
+                     AnswerMessage(Sub(Caption) Warning = Caption)
                      Main.サーバーのファイルを開くOToolStripMenuItem.PerformClick()
                      Assert.Equal("エラー", Warning)
                      Assert.Matches("! Application Exception ""The remote server returned an error: \(550\)[\s\S]*""$", Main.Dock04.TextBox1.Text)

@@ -20,10 +20,7 @@ Public Class OptionTests
                                                    End Sub)
                                       Options.TabControl1.SelectedTab = Options.TabPage5
                                       Options.Button_PropertyGridOpen.PerformClick()
-                                      OnNextDialog(Sub(Box)
-                                                       Notice = Box.Text
-                                                       Box.Controls.OfType(Of Button)().First().PerformClick()
-                                                   End Sub)
+                                      AnswerMessage(Sub(Caption) Notice = Caption)
                                       Options.OK_Button.PerformClick()
                                   End Sub)
                      Main.オプションOToolStripMenuItem.PerformClick()
@@ -47,10 +44,7 @@ Public Class OptionTests
                                       Press("OK")
                                       Options.TabControl1.SelectedTab = Options.TabPage_SetEditor
                                       Options.Button1.PerformClick()
-                                      OnNextDialog(Sub(Box)
-                                                       Notice = Box.Text
-                                                       Box.Controls.OfType(Of Button)().First().PerformClick()
-                                                   End Sub)
+                                      AnswerMessage(Sub(Caption) Notice = Caption)
                                       Options.OK_Button.PerformClick()
                                   End Sub)
                      Main.ネットワークの設定OToolStripMenuItem.PerformClick()
@@ -85,10 +79,7 @@ Public Class OptionTests
                      Main.OptioneditorSetToolStripMenuItem.PerformClick()
                      Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(f) TypeOf f Is MlIDE.SetDialog)
                      Dim Status As String = Nothing
-                     OnNextDialog(Sub(Box)
-                                      Status = Box.Text
-                                      Box.Controls.OfType(Of Button)().First().PerformClick()
-                                  End Sub)
+                     AnswerMessage(Sub(Caption) Status = Caption)
                      Main.StatstringToolStripMenuItem.PerformClick()
                      Assert.NotNull(Status)
                  End Sub)

@@ -55,6 +55,16 @@ Module Ui
                      End Sub)
     End Sub
 
+    ''' <summary>
+    ''' Hands on the caption of the next message box and presses its first button.
+    ''' </summary>
+    Public Sub AnswerMessage(ByVal Caption As Action(Of String))
+        OnNextDialog(Sub(Box)
+                         Caption(Box.Text)
+                         Box.Controls.OfType(Of Button)().First().PerformClick()
+                     End Sub)
+    End Sub
+
     Public Sub Press(ByVal ButtonText As String)
         OnNextDialog(Sub(Dialog) Dialog.Controls.OfType(Of Button)().First(Function(b) b.Text = ButtonText).PerformClick())
     End Sub
