@@ -147,6 +147,7 @@ namespace ManagedFooty2
             SetContent(System.IO.File.ReadAllText(path, GetEncoding(charSet)));
         }
 
+        /// <summary>CRLF is the one line end that EditorFooty names.</summary>
         public void SaveFile(string path, CharSetMode charSet, LineMode lineMode)
         {
             System.IO.File.WriteAllText(path, Regex.Replace(Text, "\r\n|\r|\n", "\r\n"), GetEncoding(charSet));
@@ -171,7 +172,8 @@ namespace ManagedFooty2
         private void ShowText(string text)
         {
             quiet = true;
-            Text = shownText = text;
+            Text = text;
+            shownText = Text;
             quiet = false;
             ApplyEmphasis();
         }
