@@ -5,7 +5,10 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build MlEditor1.slnx -c Release -nologo -v q
 packages=$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')
-mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" \
-  002_MlIDE/tests/MlIDE.Tests/bin/Release/net48/MlIDE.Tests.dll \
-  001_MlEditor1/tests/MlEditor1.Tests/bin/Release/net48/MlEditor1.Tests.dll \
-  -parallel none
+status=0
+# Each test assembly runs in a Mono process of its own, so that the two never share Windows Forms' state.
+for tests in 002_MlIDE/tests/MlIDE.Tests/bin/Release/net48/MlIDE.Tests.dll \
+             001_MlEditor1/tests/MlEditor1.Tests/bin/Release/net48/MlEditor1.Tests.dll; do
+  mono "$packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe" "$tests" -parallel none || status=1
+done
+exit $status
