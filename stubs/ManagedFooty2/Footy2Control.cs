@@ -303,6 +303,8 @@ namespace ManagedFooty2
             undone.Push(shownText);
             redone.Clear();
             shownText = Text;
+            // Colours set while Mono's RichTextBox handles a keystroke are lost: they are set once the edit is done.
+            if (IsHandleCreated) BeginInvoke((Action)ApplyEmphasis);
         }
 
         protected override void OnSelectionChanged(EventArgs e)

@@ -69,6 +69,15 @@ namespace MlIDE.Tests
                 Assert.Equal(Settings.Default.HTMLPROPCOLOR.ToArgb(), footy.SelectionColor.ToArgb());
                 footy.Select(18, 3);
                 Assert.Equal(Settings.Default.HTMLSTRINGCOLOR.ToArgb(), footy.SelectionColor.ToArgb());
+
+                // Typed text is coloured too: the tags by their rules, the word after them plainly.
+                footy.Select(footy.TextLength, 0);
+                editor.ReplaceText("<b>x</b> y");
+                Application.DoEvents();
+                footy.Select(footy.TextLength - 9, 1);
+                Assert.Equal(Settings.Default.HTMLTAGCOLOR.ToArgb(), footy.SelectionColor.ToArgb());
+                footy.Select(footy.TextLength - 1, 1);
+                Assert.Equal(footy.ForeColor.ToArgb(), footy.SelectionColor.ToArgb());
             }
         }
     }
