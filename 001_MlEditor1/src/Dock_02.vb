@@ -134,9 +134,11 @@ Public Class Dock_02
     Private Sub EditorFooty1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditorFooty1.Load
     End Sub
     ''' <summary>
-    ''' Makes this pane current and shows its file in the title and property grid.
+    ''' Makes this pane current and shows its file in the title and property grid. Mono raises no Enter for a docked
+    ''' form: there a document brought to the front is seen by VisibleChanged.
     ''' </summary>
-    Private Sub Dock_02_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Enter
+    Private Sub Dock_02_Enter(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Enter, MyBase.VisibleChanged
+        If Not Me.Visible Then Exit Sub
         My.Forms.FormMain.CurEditor = Me
         My.Forms.FormMain.ChangeFileTitle(System.IO.Path.GetFileName(Me.EditFile))
         My.Forms.FormMain.Dock07.SetSelectionObject(Me.FileProp)

@@ -1,5 +1,5 @@
 ''' <summary>
-''' Closing a document with the "x" of its tab strip.
+''' Closing a document with the "x" of its tab strip, and choosing one with its tab.
 ''' </summary>
 Public Class CloseTests
     <Theory>
@@ -27,6 +27,26 @@ Public Class CloseTests
                      Editor.Pane.CloseActiveContent()
                      Assert.Equal(1, Main.DockPanel1.DocumentsCount)
                      Assert.NotSame(Editor, Main.DockPanel1.Documents.Single())
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheDocumentThatTheStripShowsIsTheCurrentOne()
+        Dim File = Path.Combine(NewFolder(), "page.html")
+        IO.File.WriteAllText(File, "old")
+        WithMain(Sub(Main)
+                     Dim Untitled = Main.CurEditor
+                     Dim Editor = OpenFile(Main, File)
+                     Dim Strip = Editor.Pane.Controls.OfType(Of WeifenLuo.WinFormsUI.Docking.DockPaneStripBase)().Single()
+                     Dim MouseDown = Sub(X As Integer) GetType(Control).GetMethod("OnMouseDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Strip, {New MouseEventArgs(MouseButtons.Left, 1, X, 5, 0)})
+                     MouseDown(5)
+                     Assert.Same(Untitled, Main.CurEditor)
+                     Assert.StartsWith("Untitled - ", Main.Text)
+                     MouseDown(Strip.Width - 5)
+                     Assert.Same(Editor, Main.CurEditor)
+                     Assert.StartsWith("page.html - ", Main.Text)
+                     Assert.Same(Editor.FileProp, Main.Dock07.PropertyGrid1.SelectedObject)
+                     Assert.True(Main.上書き保存S9ToolStripMenuItem.Enabled)
                  End Sub)
     End Sub
 End Class

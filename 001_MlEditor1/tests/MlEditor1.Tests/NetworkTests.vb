@@ -65,9 +65,10 @@ Public Class NetworkTests
     <Fact>
     Public Sub CancelDoesNothingAndAFailedTransferWarnsAndLogsTheException()
         WithMain(Sub(Main)
+                     Dim Log = Main.Dock04.TextBox1.Text
                      OnNextDialog(Sub(Dialog) CType(Dialog, ftper.DialogOpenNet).Cancel_Button.PerformClick())
                      Main.サーバーのファイルを開くOToolStripMenuItem.PerformClick()
-                     Assert.EndsWith("#CreateNewFile", Main.Dock04.TextBox1.Text)
+                     Assert.Equal(Log, Main.Dock04.TextBox1.Text)
 
                      Dim Warning As String = Nothing
                      Answer(Url & "missing.html", "secret")

@@ -9,7 +9,7 @@ Public Class StartTests
                      Assert.True(Main.Dock04.Visible)
                      Assert.True(Main.Dock07.Visible)
                      Assert.False(Main.Dock03.Visible)
-                     Assert.EndsWith("#CreateNewFile", Main.Dock04.TextBox1.Text)
+                     Assert.Contains("#CreateNewFile", Main.Dock04.TextBox1.Text)
                      Main.終了ToolStripMenuItem.PerformClick()
                      Assert.Contains("Dock_04", IO.File.ReadAllText(Layout, ShiftJis))
                  End Sub)
