@@ -454,7 +454,12 @@ Public Class FormMain
     Private Sub ReadmetxtToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReadmetxtToolStripMenuItem.Click
         Dim ret = My.Computer.FileSystem.FileExists(Application.StartupPath & "/readme.txt")
         If ret = True Then
-            System.Diagnostics.Process.Start(Application.StartupPath & "/readme.txt")
+            ' Mono runs a file only as a program: there the desktop's viewer is asked to open it.
+            If Type.GetType("Mono.Runtime") Is Nothing Then
+                System.Diagnostics.Process.Start(Application.StartupPath & "/readme.txt")
+            Else
+                System.Diagnostics.Process.Start("xdg-open", """" & Application.StartupPath & "/readme.txt""")
+            End If
         End If
 
     End Sub

@@ -33,7 +33,6 @@ Partial Class OptionSetDetailsDialog
         Me.ClientSize = New System.Drawing.Size(424, 437)
         Me.Controls.Add(Me.PropertyGrid1)
         Me.Controls.Add(Me.Close_Button)
-        Me.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
         Me.MinimizeBox = False
         Me.Name = "OptionSetDetailsDialog"
         Me.ShowInTaskbar = False

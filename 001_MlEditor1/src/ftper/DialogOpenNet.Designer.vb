@@ -90,7 +90,6 @@ Namespace ftper
             Me.Controls.Add(Me.TextBox_Password)
             Me.Controls.Add(Me.OK_Button)
             Me.Controls.Add(Me.Cancel_Button)
-            Me.Font = New System.Drawing.Font("MS UI Gothic", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
             Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
             Me.MaximizeBox = False
             Me.MinimizeBox = False

@@ -25,13 +25,15 @@ namespace MlIDE.Tests
         [Fact]
         public void OkSavesTheSettingsAndCancelPutsThemBack()
         {
-            Settings.Default.Reset();
-            Assert.Equal(DialogResult.Cancel, ChangeColourAndPress("キャンセル"));
-            Assert.Equal(Color.Blue, Settings.Default.BracketCOLOR);
-
             Assert.Equal(DialogResult.OK, ChangeColourAndPress("OK"));
             Settings.Default.Reload();
             Assert.Equal(Color.Green, Settings.Default.BracketCOLOR);
+            // After a restart the colours left at their defaults come back too.
+            Assert.Equal(Color.Brown, new Settings().HTMLTAGCOLOR);
+
+            Settings.Default.Reset();
+            Assert.Equal(DialogResult.Cancel, ChangeColourAndPress("キャンセル"));
+            Assert.Equal(Color.Blue, Settings.Default.BracketCOLOR);
             Settings.Default.Reset();
         }
     }
