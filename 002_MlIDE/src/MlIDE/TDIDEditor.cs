@@ -84,6 +84,7 @@ namespace MlIDE
             if (sFD1.ShowDialog() == DialogResult.OK)
             {
                 fs.SaveText(sFD1.FileName, TextBox1.Text);
+                Editfile = sFD1.FileName;
                 return (true);
             }
             return (false);

@@ -34,6 +34,11 @@ namespace MlIDE.Tests
                 Ui.ChooseFile(saved);
                 Assert.True(editor.SaveName());
                 Assert.Equal(Encoding.GetEncoding("shift_jis").GetBytes("かきくけこ"), System.IO.File.ReadAllBytes(saved));
+
+                // Save writes again the file that Save As named, not the one opened.
+                box.Text = "さしすせそ";
+                Assert.True(editor.Save());
+                Assert.Equal(Encoding.GetEncoding("shift_jis").GetBytes("さしすせそ"), System.IO.File.ReadAllBytes(saved));
             }
         }
     }
