@@ -6,8 +6,8 @@ public class File
     private System.Text.Encoding Encoding;
 
     /// <summary>
-    /// Reads the whole file, then guesses its encoding. Returns an empty string when no encoding is
-    /// guessed.
+    /// Reads the whole file, then guesses its encoding. Text with no guessed encoding, such as plain
+    /// ASCII, is read as Shift_JIS, the encoding that SaveText writes.
     /// </summary>
     public string LoadText(string FilePath)
     {
@@ -20,7 +20,7 @@ public class File
         if (enc != null)
             return enc.GetString(b);
         else
-            return "";
+            return Encoding.GetEncoding("shift_jis").GetString(b);
 
     }
 

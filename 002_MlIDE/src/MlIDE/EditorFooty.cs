@@ -254,8 +254,8 @@ namespace MlIDE
                                        Footy2Control.IndependentFlags.Default, HTMLTAGCOLOR);
             footy2Control1.AddEmphasis(">", null, Footy2Control.EmpMode.DelimitedWord, Footy2Control.EmpType.CaseAndMbsDependent, 3, Permit,
                                        Footy2Control.IndependentFlags.Default, HTMLTAGCOLOR);
-            // Comment colouring runs from "<!--" to "//-->".
-            footy2Control1.AddEmphasis("<!--", "//-->", Footy2Control.EmpMode.PreferableEnd_LineOut, Footy2Control.EmpType.CaseAndMbsDependent,
+            // Comment colouring runs from "<!--" to "-->".
+            footy2Control1.AddEmphasis("<!--", "-->", Footy2Control.EmpMode.PreferableEnd_LineOut, Footy2Control.EmpType.CaseAndMbsDependent,
                                        5, Permit, Footy2Control.IndependentFlags.Default,
                                        Settings.Default.HTMLCommentOutColor);
             Color TAGCOLOR = Settings.Default.HTMLTAGCOLOR;
@@ -456,12 +456,14 @@ namespace MlIDE
             元に戻すToolStripMenuItem.Name = "元に戻すToolStripMenuItem";
             元に戻すToolStripMenuItem.Size = new Size(114, 22);
             元に戻すToolStripMenuItem.Text = "元に戻す(&U)";
+            元に戻すToolStripMenuItem.Click += (sender, e) => Undo();
             // 
             // やり直しToolStripMenuItem
             // 
             やり直しToolStripMenuItem.Name = "やり直しToolStripMenuItem";
             やり直しToolStripMenuItem.Size = new Size(114, 22);
             やり直しToolStripMenuItem.Text = "やり直し(&R)";
+            やり直しToolStripMenuItem.Click += (sender, e) => Redo();
             // 
             // toolStripMenuItem1
             // 
@@ -473,18 +475,21 @@ namespace MlIDE
             切り取りTToolStripMenuItem.Name = "切り取りTToolStripMenuItem";
             切り取りTToolStripMenuItem.Size = new Size(114, 22);
             切り取りTToolStripMenuItem.Text = "切り取り(&T)";
+            切り取りTToolStripMenuItem.Click += (sender, e) => Cut();
             // 
             // コピーCToolStripMenuItem
             // 
             コピーCToolStripMenuItem.Name = "コピーCToolStripMenuItem";
             コピーCToolStripMenuItem.Size = new Size(114, 22);
             コピーCToolStripMenuItem.Text = "コピー(&C)";
+            コピーCToolStripMenuItem.Click += (sender, e) => Copy();
             // 
             // 貼り付けPToolStripMenuItem
             // 
             貼り付けPToolStripMenuItem.Name = "貼り付けPToolStripMenuItem";
             貼り付けPToolStripMenuItem.Size = new Size(114, 22);
             貼り付けPToolStripMenuItem.Text = "貼り付け(&P)";
+            貼り付けPToolStripMenuItem.Click += (sender, e) => Paste();
             // 
             // toolStripMenuItem2
             // 
@@ -496,10 +501,11 @@ namespace MlIDE
             すべて選択AToolStripMenuItem.Name = "すべて選択AToolStripMenuItem";
             すべて選択AToolStripMenuItem.Size = new Size(114, 22);
             すべて選択AToolStripMenuItem.Text = "すべて選択(&A)";
+            すべて選択AToolStripMenuItem.Click += (sender, e) => SelectAll();
             // 
             // sFD1
             // 
-            sFD1.Filter = "HTML形式|*.html|テキスト ドキュメント|*txt|すべてのファイル|*";
+            sFD1.Filter = "HTML形式|*.html|テキスト ドキュメント|*.txt|すべてのファイル|*";
             // 
             // EditorFooty
             // 

@@ -106,7 +106,6 @@ namespace MlIDE
             DisplayEditText();
             TextBox1.SelectionStart = SelectionNow;
             TextBox1.SelectionLength = 0;
-            TextBox1.SelectionStart = SelectionNow + 1;
         }
 
         public void DisplayHtmlText()
@@ -127,7 +126,7 @@ namespace MlIDE
                 // The search for "}" starts at the caret. A result of -1 means none follows, and
                 // nothing more is bolded.
                 int tmp = TextBox1.Text.IndexOfAny("}".ToCharArray(), SelectionNow);
-                MessageBox.Show(Convert.ToString(tmp));
+                Console.WriteLine(tmp);
                 if (tmp != -1)
                 {
                     TextBox1.SelectionStart = tmp;
@@ -159,9 +158,12 @@ namespace MlIDE
         private void _DEBUG_Click(object sender, EventArgs e)
         {
             MessageBox.Show(TextBox1.Rtf.ToString());
-            TextBox1.Rtf =
+            // The sample goes through a box of its own to the temporary folder: the document stays as it is.
+            var sample = new RichTextBox();
+            sample.Rtf =
                 "{\\rtf1\\ansi\\ansicpg932\\deff0\\deflang1033\\deflangfe1041{\\fonttbl{\\f0\fnil\\fcharset128 MS UI Gothic;}}\\viewkind4\\uc1\\pard\\lang1041\\f0\\fs23 Hello \\b world! \\b0\\par";
-            TextBox1.SaveFile(@"C:/Temp/test.rtf");
+            sample.SaveFile(System.IO.Path.Combine(System.IO.Path.GetTempPath(), "test.rtf"));
+            sample.Dispose();
         }
 
         private System.ComponentModel.IContainer components;
@@ -254,7 +256,7 @@ namespace MlIDE
             // 
             // sFD1
             // 
-            sFD1.Filter = "HTML形式|*.html|テキスト ドキュメント|*txt|すべてのファイル|*";
+            sFD1.Filter = "HTML形式|*.html|テキスト ドキュメント|*.txt|すべてのファイル|*";
             // 
             // TDIDEditor
             // 

@@ -33,7 +33,7 @@ namespace MlIDE.Tests
             Assert.Equal(Encoding.GetEncoding("shift_jis").GetBytes("日本語のテキスト"), System.IO.File.ReadAllBytes(path));
             Assert.Equal("日本語のテキスト", file.LoadText(path));
             System.IO.File.WriteAllText(path, "plain");
-            Assert.Equal("", file.LoadText(path));
+            Assert.Equal("plain", file.LoadText(path));
         }
     }
 }

@@ -43,6 +43,15 @@ namespace MlIDE.Tests
                 Assert.Equal(2, caret.Line);
                 editor.ReplaceText("置換");
                 Assert.True(editor.Modified);
+
+                // The editor's context menu: select all and cut empty it, undo brings the text back.
+                Footy2Control footy = editor.Controls.OfType<Footy2Control>().Single();
+                string text = footy.Text;
+                footy.ContextMenuStrip.Items[7].PerformClick();
+                footy.ContextMenuStrip.Items[3].PerformClick();
+                Assert.Equal("", footy.Text);
+                footy.ContextMenuStrip.Items[0].PerformClick();
+                Assert.Equal(text, footy.Text);
                 Assert.True(editor.Save());
                 Assert.False(editor.Modified);
                 Assert.Equal(ShiftJis.GetBytes("<html>\r\n日本語 置換\r\nabc 終わり\r\n</html>"), System.IO.File.ReadAllBytes(path));

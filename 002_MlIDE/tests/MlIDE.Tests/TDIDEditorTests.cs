@@ -39,6 +39,14 @@ namespace MlIDE.Tests
                 box.Text = "さしすせそ";
                 Assert.True(editor.Save());
                 Assert.Equal(Encoding.GetEncoding("shift_jis").GetBytes("さしすせそ"), System.IO.File.ReadAllBytes(saved));
+
+                // DEBUG writes its sample to the temporary folder and leaves the document as it was.
+                string sample = Path.Combine(Path.GetTempPath(), "test.rtf");
+                System.IO.File.Delete(sample);
+                Ui.OnNextDialog(dialog => dialog.Controls.OfType<Button>().First().PerformClick());
+                editor.Controls.OfType<ToolStrip>().Single().Items["_DEBUG"].PerformClick();
+                Assert.Contains("world!", System.IO.File.ReadAllText(sample));
+                Assert.Equal("さしすせそ", box.Text);
             }
         }
     }
