@@ -1,8 +1,8 @@
 Public Class DialogReplace
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
         Try
-            ' Always passes False, as the find dialog does when its up option is chosen.
-            FormMain.CurEditor.Find(TextBox_find.Text, False)
+            ' Always passes True, as the find dialog does when its down option is chosen.
+            FormMain.CurEditor.Find(TextBox_find.Text, True)
         Catch
         End Try
 

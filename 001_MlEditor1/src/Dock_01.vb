@@ -6,7 +6,7 @@ Public Class Dock_01
         End Get
     End Property
 
-    Private Sub リロードToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub リロードToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click
         Me.WebBrowser1.Refresh(WebBrowserRefreshOption.Completely)
     End Sub
     Private _temppath As String

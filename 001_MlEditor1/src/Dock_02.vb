@@ -148,9 +148,12 @@ Public Class Dock_02
         If Me.EditorFooty1.Modified = True Then
             Select Case MessageBox.Show("ファイルへの変更を保存しますか？", My.Application.Info.ProductName, MessageBoxButtons.YesNoCancel, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button1)
                 Case Windows.Forms.DialogResult.Yes
-                    Me.Save()
-                    '閉じる
-                    Me.Close()
+                    ' A save that fails or is cancelled keeps the pane open with its changes.
+                    If Not Me.Save() Then
+                        e.Cancel = True
+                        Exit Sub
+                    End If
+                    ' Saved: the close under way goes on below.
                 Case Windows.Forms.DialogResult.Cancel
                     ' Cancel keeps the pane open and skips the cleanup below.
                     e.Cancel = True

@@ -174,7 +174,7 @@ Partial Class FormMain
         '
         'oFD1
         '
-        Me.oFD1.Filter = "HTML形式|*.html|テキスト ドキュメント|*txt|すべてのファイル|*"
+        Me.oFD1.Filter = "HTML形式|*.html|テキスト ドキュメント|*.txt|すべてのファイル|*"
         '
         'ToolStripPanel_FormMain
         '

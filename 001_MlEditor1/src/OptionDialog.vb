@@ -114,6 +114,7 @@ Public Class OptionDialog
         If SetEditorColorDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             NeedRestart = True
         End If
+        SetEditorColorDialog.Dispose()
     End Sub
 
     ''' <summary>

@@ -21,6 +21,21 @@ Public Class CloseTests
     End Sub
 
     <Fact>
+    Public Sub ADocumentStaysOpenWhenItsSaveIsCancelled()
+        WithMain(Sub(Main)
+                     Dim Editor = CType(Main.CurEditor, Dock_02)
+                     Footy(Editor).SelectedText = "new"
+                     OnNextDialog(Sub(Box)
+                                      OnNextDialog(Sub(Dialog) CType(Dialog.CancelButton, Button).PerformClick())
+                                      Box.Controls.OfType(Of Button)().First(Function(b) b.Text = "Yes").PerformClick()
+                                  End Sub)
+                     Editor.Pane.CloseActiveContent()
+                     Assert.Same(Editor, Main.DockPanel1.Documents.Single())
+                     Assert.Equal("new", Footy(Editor).Text)
+                 End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ClosingTheLastDocumentOpensAFreshOne()
         WithMain(Sub(Main)
                      Dim Editor = CType(Main.CurEditor, Dock_02)

@@ -47,6 +47,9 @@ Public Class EditTests
                      Replace.TextBox_replace.Text = "X"
                      Replace.Button_replace.PerformClick()
                      Assert.Equal("X" & vbLf & "def abc", Box.Text)
+                     Replace.TextBox_find.Text = "abc"
+                     Replace.OK_Button.PerformClick()
+                     Assert.Equal(6, Box.SelectionStart)
                  End Sub)
     End Sub
 
