@@ -11,7 +11,7 @@ public class CharFunc
         //変数の宣言
         int intLen = byts.Length;   //byte配列の大きさ
         int _EUC = 0;
-        int nutF = 0;
+        int _NullAfterAscii = 0;
         int _Shift_JIS = 0;
         int _Unicode0 = 0;
         int _UTF_8 = 0;
@@ -30,7 +30,7 @@ public class CharFunc
                 // high byte of a little-endian UTF-16 ASCII character.
                 if (((intLen - 1) > i) && (byts[i] == 0x00 && i > 0 && byts[i - 1] <= 0x7F))
                 {
-                    nutF++;
+                    _NullAfterAscii++;
                 }
             }
         }
@@ -39,7 +39,7 @@ public class CharFunc
         //制御文字が含まれ、かつ直前がASCIIである0x00がある場合はUnicodeである可能性が高い
         if (_Unicode0 > 0)
         {
-            if ((nutF > 0))
+            if ((_NullAfterAscii > 0))
             {
                 return Encoding.Unicode;
             }

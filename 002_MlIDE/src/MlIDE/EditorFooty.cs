@@ -245,15 +245,14 @@ namespace MlIDE
             footy2Control1.AddEmphasis("\"", "\"", Footy2Control.EmpMode.StringWithQuote_AllowInline, Footy2Control.EmpType.CaseAndMbsDependent,
                                        2, Permit, Footy2Control.IndependentFlags.Default,
                                        Settings.Default.HTMLSTRINGCOLOR);
-            Color HTMLTAGCOLOR = Settings.Default.BracketCOLOR;
-            // "<", "</" and ">" share the colour from the BracketCOLOR setting, not the
-            // HTMLTAGCOLOR setting.
+            Color BRACKETCOLOR = Settings.Default.BracketCOLOR;
+            // "<", "</" and ">" share the colour from the BracketCOLOR setting.
             footy2Control1.AddEmphasis("<", null, Footy2Control.EmpMode.DelimitedWord, Footy2Control.EmpType.CaseAndMbsDependent, 3, Permit,
-                                       Footy2Control.IndependentFlags.Default, HTMLTAGCOLOR);
+                                       Footy2Control.IndependentFlags.Default, BRACKETCOLOR);
             footy2Control1.AddEmphasis("</", null, Footy2Control.EmpMode.DelimitedWord, Footy2Control.EmpType.CaseAndMbsDependent, 3, Permit,
-                                       Footy2Control.IndependentFlags.Default, HTMLTAGCOLOR);
+                                       Footy2Control.IndependentFlags.Default, BRACKETCOLOR);
             footy2Control1.AddEmphasis(">", null, Footy2Control.EmpMode.DelimitedWord, Footy2Control.EmpType.CaseAndMbsDependent, 3, Permit,
-                                       Footy2Control.IndependentFlags.Default, HTMLTAGCOLOR);
+                                       Footy2Control.IndependentFlags.Default, BRACKETCOLOR);
             // Comment colouring runs from "<!--" to "-->".
             footy2Control1.AddEmphasis("<!--", "-->", Footy2Control.EmpMode.PreferableEnd_LineOut, Footy2Control.EmpType.CaseAndMbsDependent,
                                        5, Permit, Footy2Control.IndependentFlags.Default,
@@ -261,9 +260,8 @@ namespace MlIDE
             Color TAGCOLOR = Settings.Default.HTMLTAGCOLOR;
             // Resources.HTML holds one tag name per line. Each name gets an opening rule and a
             // "/"-prefixed closing rule, both case-insensitive, so "div" also adds "/div".
-            string tags = Resources.HTML;
-            string tag = "";
-            var Reader = new System.IO.StringReader(tags);
+            string tag;
+            var Reader = new System.IO.StringReader(Resources.HTML);
             // Peek returns -1 once the string is used up, which ends the loop.
             while (Reader.Peek() > -1)
             {
@@ -279,8 +277,7 @@ namespace MlIDE
             Color HTMLPROPTAGCOLOR = Settings.Default.HTMLPROPCOLOR;
             // Resources.Props holds one attribute name per line. These rules also set
             // ForceKeyWordCaps.
-            string Props = Resources.Props;
-            Reader = new System.IO.StringReader(Props);
+            Reader = new System.IO.StringReader(Resources.Props);
             while (Reader.Peek() > -1)
             {
                 tag = Reader.ReadLine();

@@ -125,11 +125,11 @@ namespace MlIDE
                 TextBox1.SelectionStart = SelectionNow;
                 // The search for "}" starts at the caret. A result of -1 means none follows, and
                 // nothing more is bolded.
-                int tmp = TextBox1.Text.IndexOfAny("}".ToCharArray(), SelectionNow);
-                Console.WriteLine(tmp);
-                if (tmp != -1)
+                int closeBrace = TextBox1.Text.IndexOfAny("}".ToCharArray(), SelectionNow);
+                Console.WriteLine(closeBrace);
+                if (closeBrace != -1)
                 {
-                    TextBox1.SelectionStart = tmp;
+                    TextBox1.SelectionStart = closeBrace;
                     TextBox1.SelectionLength = 1;
                     TextBox1.SelectionFont = fontbold;
                 }
@@ -157,7 +157,7 @@ namespace MlIDE
 
         private void _DEBUG_Click(object sender, EventArgs e)
         {
-            MessageBox.Show(TextBox1.Rtf.ToString());
+            MessageBox.Show(TextBox1.Rtf);
             // The sample goes through a box of its own to the temporary folder: the document stays as it is.
             var sample = new RichTextBox();
             sample.Rtf =

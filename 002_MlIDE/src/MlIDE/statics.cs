@@ -17,7 +17,7 @@ namespace MlIDE
 			 Attribute.GetCustomAttribute(
 			 Assembly.GetExecutingAssembly() ,typeof(AssemblyProductAttribute));
             Console.WriteLine(productAttr.Product);
-		    return productAttr.Product.ToString();
+		    return productAttr.Product;
 	    }
 	    /// <summary>
 	    /// The product version comes from the file's version resource, so it can differ from the
