@@ -12,14 +12,11 @@ Public Class DialogFind
         Me.Close()
     End Sub
 
-    ''' <summary>
-    ''' Bound to Click, not CheckedChanged.
-    ''' </summary>
-    Private Sub RadioButton_front_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_front.Click
+    Private Sub RadioButton_front_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_front.Click
         RadioButton_back.Checked = ChangeBoolean(RadioButton_front.Checked)
     End Sub
 
-    Private Sub RadioButton_back_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_back.Click
+    Private Sub RadioButton_back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton_back.Click
         RadioButton_front.Checked = ChangeBoolean(RadioButton_back.Checked)
     End Sub
 

@@ -182,24 +182,23 @@ Public Class Dock_02
 
 
     Private Sub EditorFooty1_FileIn(ByVal sender As Object, ByVal e As EventArgsEx) Handles EditorFooty1.FileIn
-        ' e.Message carries a path; slot 0 of the status bar holds messages, slot 1 the cursor
-        ' position.
-        My.Forms.FormMain.ChangeStatubarString("ファイル""" & System.IO.Path.GetFileName(e.Message) & """を開きました。", 0, Nothing)
+        ' e.Message carries a path.
+        My.Forms.FormMain.ChangeStatubarString("ファイル""" & System.IO.Path.GetFileName(e.Message) & """を開きました。", FormMain.STATUSBAR.STATLABEL_STATE, Nothing)
         My.Forms.FormMain.ChangeFileTitle(System.IO.Path.GetFileName(e.Message))
 
     End Sub
     Private Sub EditorFooty1_FileOut(ByVal sender As Object, ByVal e As EventArgsEx) Handles EditorFooty1.FileOut
         ' Network mode only changes this wording; saving to the server is a separate command.
         If IsNetWorkMode Then
-            My.Forms.FormMain.ChangeStatubarString("インターネット一時ファイル""" & System.IO.Path.GetFileName(e.Message) & """に保存しました。変更をサーバー上に変更するには[ネットワーク]->[サーバーに保存]コマンドを実行する必要があります。", 0, Nothing)
+            My.Forms.FormMain.ChangeStatubarString("インターネット一時ファイル""" & System.IO.Path.GetFileName(e.Message) & """に保存しました。変更をサーバー上に変更するには[ネットワーク]->[サーバーに保存]コマンドを実行する必要があります。", FormMain.STATUSBAR.STATLABEL_STATE, Nothing)
         Else
-            My.Forms.FormMain.ChangeStatubarString("ファイル""" & System.IO.Path.GetFileName(e.Message) & """に保存しました。", 0, Nothing)
+            My.Forms.FormMain.ChangeStatubarString("ファイル""" & System.IO.Path.GetFileName(e.Message) & """に保存しました。", FormMain.STATUSBAR.STATLABEL_STATE, Nothing)
         End If
         My.Forms.FormMain.ChangeFileTitle(System.IO.Path.GetFileName(e.Message))
     End Sub
 
     Private Sub EditorFooty1_EditCurChanged(ByVal sender As Object, ByVal e As MlIDE.EventArgsEditState) Handles EditorFooty1.EditCurChanged
-        My.Forms.FormMain.ChangeStatubarString(e.Line & "行 , " & e.Column & "列", 1, Nothing)
+        My.Forms.FormMain.ChangeStatubarString(e.Line & "行 , " & e.Column & "列", FormMain.STATUSBAR.STATLABEL_EDITCUR, Nothing)
     End Sub
 
 End Class

@@ -13,7 +13,7 @@ Public Class Dock_07
     ''' Closing is cancelled so the same instance can be shown again; the menu tick is cleared to
     ''' match.
     ''' </summary>
-    Private Sub Dock_02_Closing(ByVal sender As Object, _
+    Private Sub Dock_07_Closing(ByVal sender As Object, _
                        ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         '既定の処理をキャンセル

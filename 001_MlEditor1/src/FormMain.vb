@@ -74,7 +74,7 @@ Public Class FormMain
     ''' Index takes STATUSBAR values. Any value outside 0 to 2 changes no label but still repaints.
     ''' Refresh paints at once rather than waiting for the message loop.
     ''' </summary>
-    Public Sub ChangeStatubarString(Str As String, Optional Index As Byte = 0, Optional Image As Image = Nothing)
+    Public Sub ChangeStatubarString(Str As String, Optional Index As Byte = STATUSBAR.STATLABEL_STATE, Optional Image As Image = Nothing)
         Select Case Index
             Case STATUSBAR.STATLABEL_ICON
                 ToolStripStatusIcon.Image = Image
@@ -128,10 +128,10 @@ Public Class FormMain
         ' whatever was saved.
         My.Settings.DockWindows_ErrorWindowShow = False
         ' When index.conf is missing, SerchIndexLists stays Nothing.
-        If IO.File.Exists(Application.StartupPath.ToString & "/index.conf") Then
-            SerchIndexLists = My.Computer.FileSystem.ReadAllText(Application.StartupPath.ToString & "/index.conf")
+        If IO.File.Exists(Application.StartupPath & "/index.conf") Then
+            SerchIndexLists = My.Computer.FileSystem.ReadAllText(Application.StartupPath & "/index.conf")
         End If
-        Console.WriteLine( IO.File.Exists(Application.StartupPath.ToString & "/index.conf"))
+        Console.WriteLine( IO.File.Exists(Application.StartupPath & "/index.conf"))
         Console.WriteLine(SerchIndexLists)
         ChangeFileTitle("")
         Console.WriteLine(My.Settings.DockWindows_ErrorWindowShow)
@@ -411,14 +411,11 @@ Public Class FormMain
             Dim toPath As String = System.IO.Path.GetTempPath() &
                        System.IO.Path.GetFileName(NetData.URL)
 
-            Dim aaa As Boolean
-
             If NetData.Result = Windows.Forms.DialogResult.OK Then
                 ' The editor text is written to the temp file first. The upload then sends that
                 ' file, not the editor's own file.
                 CurEditor._sSave(toPath)
-                aaa = FTP.FTPUpload(NetData.URL, toPath, NetData.UserName, NetData.Password)
-                If aaa = True Then
+                If FTP.FTPUpload(NetData.URL, toPath, NetData.UserName, NetData.Password) Then
                     ChangeStatubarString("""" & NetData.URL & """にファイルを保存しました。")
 
                     LogAdd("#Network[SAVE] :" & NetData.URL)
@@ -452,8 +449,7 @@ Public Class FormMain
     End Sub
 
     Private Sub ReadmetxtToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReadmetxtToolStripMenuItem.Click
-        Dim ret = My.Computer.FileSystem.FileExists(Application.StartupPath & "/readme.txt")
-        If ret = True Then
+        If My.Computer.FileSystem.FileExists(Application.StartupPath & "/readme.txt") Then
             ' Mono runs a file only as a program: there the desktop's viewer is asked to open it.
             If Type.GetType("Mono.Runtime") Is Nothing Then
                 System.Diagnostics.Process.Start(Application.StartupPath & "/readme.txt")
