@@ -61,7 +61,6 @@ Public Class FormMain
                 ' This reads CurEditor after C_Editor was assigned above, so it logs the new
                 ' editor. It is reached only when the value is not Nothing.
                 LogAdd("#Window ChangeActiveEditor :" & CurEditor.EditFile)
-                Dock07.SetSelectionObject(CurEditor.FileProperty)
 
             End If
         End Set
